@@ -1,0 +1,8 @@
+using System.Windows;
+
+namespace Integral
+{
+    public partial class App : Application
+    {
+    }
+}

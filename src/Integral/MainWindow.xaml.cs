@@ -1,0 +1,75 @@
+using System;
+using System.Net.WebSockets;
+using System.Windows;
+using System.Windows.Controls;
+using System.Drawing.Printing;
+
+namespace Integral
+{
+    public partial class MainWindow : Window
+    {
+        public delegate double f(double x);
+
+        public MainWindow()
+        {
+            InitializeComponent();
+        }
+
+        public double function(double x)
+        {
+            // Defined only where 16 - 3x >= 0 (x <= 16/3) and sin(x) != 0; otherwise the result is
+            // NaN or infinite, and that carries into the sum.
+            return Math.Sqrt(16 - 3 * x) / Math.Sin(x);
+        }
+        public double integr(f func, double a, double b, double n)
+        {
+            double result = 0;
+            // Step width, e.g. a=0.5, b=1.5, n=4 gives h=0.25.
+            double h = (b - a) / n;
+
+            // Runs ceil(n) times, so a fractional n overshoots b; n=0 makes h infinite and sums
+            // nothing.
+            for (double i = 0; i <= n - 1; i++)
+            {
+                double x1 = a + h * i;
+                double x2 = a + h * (i + 1);
+                result += (func(x1) + func(x2)) * h / 2;
+            }
+
+            return result;
+        }
+
+        public void Enter_Click(object sender, RoutedEventArgs e)
+        {
+            // Throws FormatException on non-numeric text; parsing follows the current culture.
+            double A = Convert.ToDouble(aline.Text);
+            double B = Convert.ToDouble(bline.Text);
+            double N = Convert.ToDouble(nline.Text);
+            // Clearing fires TextChanged, which disables Enter again.
+            aline.Text = "";
+            bline.Text = "";
+            nline.Text = "";
+
+            f func = function;
+
+            double result_integral = integr(func, A, B, N);
+            resultline.Text = string.Format("{0}", result_integral);
+        }
+
+        public void aline_TextChanged(object sender, TextChangedEventArgs e)
+        {
+            if (aline.Text != "" && bline.Text != "" && nline.Text != "")
+                Enter.IsEnabled = true;
+            else
+                Enter.IsEnabled = false;
+        }
+
+        public void bline_TextChanged(object sender, TextChangedEventArgs e)
+        {
+            if (aline.Text != "" && bline.Text != "" && nline.Text != "")
+                Enter.IsEnabled = true;
+            else
+                Enter.IsEnabled = false;
+        }
+    }
+}
