@@ -200,7 +200,7 @@ Public Class Integral21
     End Sub
 
     Private Sub Loesung6_Click(sender As Object, e As EventArgs) Handles Loesung6.Click
-        Process.Start("https://www.pdf-archiv.example/Integral/Integral_Aufgabe273.pdf")
+        Process.Start("https://www.pdf-archiv.example/Integral/Integral_Aufgabe286.pdf")
     End Sub
 
     Private Sub Bild1_MouseClick(sender As Object, e As MouseEventArgs) Handles Bild1.MouseClick

@@ -1,0 +1,9 @@
+Namespace Integral
+Public Class Integral8
+
+    Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
+        Integral0.Visible = True
+        Me.Close()
+    End Sub
+End Class
+End Namespace
