@@ -1,5 +1,3 @@
-Imports Integral
-
 Public Class NavigationTests
     Private Class Start
         Inherits My.MyApplication

@@ -1,5 +1,3 @@
-Imports Integral
-
 Public Class Page22Tests
     Implements IDisposable
 
