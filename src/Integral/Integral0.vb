@@ -12,10 +12,16 @@ Public Class Integral0
 
     Private Sub Rechner_Click(sender As Object, e As EventArgs) Handles Rechner.Click
 
+        p?.Dispose()
         p = Process.Start("calc.exe")
         ' Waiting until the calculator accepts input gives it time to create its main window, so
-        ' MainWindowHandle is set before SetWindowPos uses it.
-        p.WaitForInputIdle()
+        ' MainWindowHandle is set before SetWindowPos uses it. A launcher that has handed the
+        ' calculator to another process and exited has no window to wait for or to keep on top.
+        Try
+            p.WaitForInputIdle()
+        Catch ex As InvalidOperationException
+            Exit Sub
+        End Try
 
         ' Passing -1 (HWND_TOPMOST) keeps the calculator above other windows. SWP_NOSIZE and
         ' SWP_NOMOVE make the zero position and size arguments ignored.

@@ -3,6 +3,7 @@ using System.Net.WebSockets;
 using System.Windows;
 using System.Windows.Controls;
 using System.Drawing.Printing;
+using System.Globalization;
 
 namespace Integral
 {
@@ -27,8 +28,7 @@ namespace Integral
             // Step width, e.g. a=0.5, b=1.5, n=4 gives h=0.25.
             double h = (b - a) / n;
 
-            // Runs ceil(n) times, so a fractional n overshoots b; n=0 makes h infinite and sums
-            // nothing.
+            // Runs n times for a whole n; n=0 makes h infinite and sums nothing.
             for (double i = 0; i <= n - 1; i++)
             {
                 double x1 = a + h * i;
@@ -41,10 +41,15 @@ namespace Integral
 
         public void Enter_Click(object sender, RoutedEventArgs e)
         {
-            // Throws FormatException on non-numeric text; parsing follows the current culture.
-            double A = Convert.ToDouble(aline.Text);
-            double B = Convert.ToDouble(bline.Text);
-            double N = Convert.ToDouble(nline.Text);
+            // Parsing follows the current culture; a and b take its decimal separator alone, and the
+            // number of steps n is a whole number.
+            if (!double.TryParse(aline.Text, NumberStyles.Float, CultureInfo.CurrentCulture, out double A)
+                || !double.TryParse(bline.Text, NumberStyles.Float, CultureInfo.CurrentCulture, out double B)
+                || !int.TryParse(nline.Text, NumberStyles.Integer, CultureInfo.CurrentCulture, out int N))
+            {
+                MessageBox.Show("Bitte geben Sie für a und b Zahlen und für n eine ganze Zahl ein.");
+                return;
+            }
             // Clearing fires TextChanged, which disables Enter again.
             aline.Text = "";
             bline.Text = "";
