@@ -97,17 +97,11 @@ Public Class Integral21
     ''' <summary>
     ''' WaitForInputIdle lets the calculator create its main window before its handle is read. An
     ''' hWndInsertAfter of -1 is HWND_TOPMOST, and SWP_NOSIZE Or SWP_NOMOVE make SetWindowPos ignore
-    ''' the zero position and size arguments. A launcher that has handed the calculator to another
-    ''' process and exited has no window to wait for or to keep on top.
+    ''' the zero position and size arguments.
     ''' </summary>
     Private Sub Rechner_Click(sender As Object, e As EventArgs)
-        p?.Dispose()
         p = Process.Start("calc.exe")
-        Try
-            p.WaitForInputIdle()
-        Catch ex As InvalidOperationException
-            Exit Sub
-        End Try
+        p.WaitForInputIdle()
         SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOSIZE Or SWP_NOMOVE)
     End Sub
 
