@@ -29,7 +29,7 @@ Public Class Integral0
 
     End Sub
 
-    Private Sub Label_Click(sender As Object, e As EventArgs) Handles Label1.Click
+    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
         Integral1.Visible = True
         Me.Hide()
 

@@ -239,7 +239,7 @@ Public Class Integral21
         End If
     End Sub
 
-    Private Sub Integral19_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Integral21_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
     End Sub
 End Class
