@@ -1,8 +1,6 @@
 using System;
-using System.Net.WebSockets;
 using System.Windows;
 using System.Windows.Controls;
-using System.Drawing.Printing;
 using System.Globalization;
 
 namespace Integral
@@ -55,9 +53,7 @@ namespace Integral
             bline.Text = "";
             nline.Text = "";
 
-            f func = function;
-
-            double result_integral = integr(func, A, B, N);
+            double result_integral = integr(function, A, B, N);
             resultline.Text = string.Format("{0}", result_integral);
         }
 
